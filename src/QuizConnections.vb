@@ -179,7 +179,7 @@ Public Class QuizConnections
 
         ' The body runs only when Value is 1 or more; after it has run once, the spinner is
         ' limited to 0 to 480 in steps of 1.
-        For Int = 1 To Convert.ToInt32(NumericUpDown1.Value)
+        For Int As Integer = 1 To Convert.ToInt32(NumericUpDown1.Value)
             NumericUpDown1.Minimum = 0
             NumericUpDown1.Maximum = 480
             NumericUpDown1.Increment = 1

@@ -34,7 +34,7 @@ Public Class QuizConnections1
         Me.Question2.Text = ds.Tables("database1").Rows(1)(1)
         Me.Answer1.Text = ds.Tables("database1").Rows(0)(2)
         Me.Answer2.Text = ds.Tables("database1").Rows(1)(2)
-        Me.Answer3.Text = ds.Tables("database1").Rows(1)(2)
+        Me.Answer3.Text = ds.Tables("database1").Rows(2)(2)
 
     End Sub
 

@@ -282,9 +282,12 @@ Partial Public Class TestersQuestions
         Val(RightOrWrong27.Text)
 
 
-        ' ShowDialog blocks until the score dialog closes. It opens only while TotalLabel is still
-        ' empty, which is the first reveal, because the next line fills TotalLabel.
-        If TotalLabel.Text = "" Then YourScoreTodayIs.ShowDialog()
+        ' ShowDialog blocks until the score dialog closes. It opens only while TotalLabel still
+        ' differs from the total, which is the first reveal, because the next line fills TotalLabel.
+        If TotalLabel.Text <> Total.Text Then
+            YourScoreTodayIs.YourResultTodayIs.Text = Total.Text
+            YourScoreTodayIs.ShowDialog()
+        End If
         If Not Total.Text = "" Then TotalLabel.Text = Total.Text
         If Not TotalLabel.Text = "" Then
         End If

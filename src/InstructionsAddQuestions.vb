@@ -1,0 +1,3 @@
+Public Class InstructionsAddQuestions
+
+End Class

@@ -1,0 +1,3 @@
+Public Class InstructionsForTimer
+
+End Class

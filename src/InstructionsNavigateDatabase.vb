@@ -1,0 +1,3 @@
+Public Class InstructionsNavigateDatabase
+
+End Class
