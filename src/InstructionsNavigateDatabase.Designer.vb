@@ -30,7 +30,7 @@ Partial Class InstructionsNavigateDatabase
         Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label1.Location = New System.Drawing.Point(12, 12)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(560, 200)
+        Me.Label1.Size = New System.Drawing.Size(700, 200)
         Me.Label1.TabIndex = 0
         Me.Label1.Text = "The Navigate Database buttons step through the questions in the database." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
     "Next Record shows the next question and Previous Record the one before it." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
@@ -44,7 +44,7 @@ Partial Class InstructionsNavigateDatabase
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.Snow
-        Me.ClientSize = New System.Drawing.Size(584, 224)
+        Me.ClientSize = New System.Drawing.Size(724, 224)
         Me.Controls.Add(Me.Label1)
         Me.Name = "InstructionsNavigateDatabase"
         Me.Text = "Navigate Database Instructions"

@@ -22,17 +22,17 @@ Partial Class adminPanel
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.DataGridView1 = New System.Windows.Forms.DataGridView()
+        Me.DataGrid1 = New System.Windows.Forms.DataGrid()
         Me.btnSave = New System.Windows.Forms.Button()
-        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataGrid1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'DataGridView1
+        'DataGrid1
         '
-        Me.DataGridView1.Location = New System.Drawing.Point(12, 12)
-        Me.DataGridView1.Name = "DataGridView1"
-        Me.DataGridView1.Size = New System.Drawing.Size(560, 250)
-        Me.DataGridView1.TabIndex = 0
+        Me.DataGrid1.Location = New System.Drawing.Point(12, 12)
+        Me.DataGrid1.Name = "DataGrid1"
+        Me.DataGrid1.Size = New System.Drawing.Size(560, 250)
+        Me.DataGrid1.TabIndex = 0
         '
         'btnSave
         '
@@ -49,13 +49,13 @@ Partial Class adminPanel
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(584, 307)
         Me.Controls.Add(Me.btnSave)
-        Me.Controls.Add(Me.DataGridView1)
+        Me.Controls.Add(Me.DataGrid1)
         Me.Name = "adminPanel"
         Me.Text = "Edit User Accounts"
-        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataGrid1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGrid1 As System.Windows.Forms.DataGrid
     Friend WithEvents btnSave As System.Windows.Forms.Button
 End Class

@@ -20,7 +20,7 @@ Public Class adminPanel
         sql = "SELECT * FROM tblContacts"
         da = New OleDbDataAdapter(sql, con)
         da.Fill(ds, "tblContacts")
-        DataGridView1.DataSource = ds.tblContacts
+        DataGrid1.DataSource = ds.tblContacts
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click

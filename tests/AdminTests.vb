@@ -76,7 +76,7 @@ Public Class AdminTests
                 editor.Show()
                 editor.Button1.PerformClick()
                 Dim panel = Forms.adminPanel
-                Dim contacts = CType(panel.DataGridView1.DataSource, Database1DataSet.tblContactsDataTable)
+                Dim contacts = CType(panel.DataGrid1.DataSource, Database1DataSet.tblContactsDataTable)
                 contacts.AddtblContactsRow("dave", "damson", "120")
                 contacts.Single(Function(row) row.UserName = "bob").UserPassword = "blueberry"
                 Assert.Equal({"Data updated"}, Run(AddressOf panel.btnSave.PerformClick))
