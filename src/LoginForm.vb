@@ -10,7 +10,6 @@ Public Class LoginForm
     Private Sub cmdLogin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLogin.Click
         Dim cmd As OleDbCommand, sql As String
         Dim Reader As OleDbDataReader
-        con.Close()
         dbProvider = "PROVIDER=Microsoft.Jet.OLEDB.4.0;"
         dbSource = "Data Source = " & AppDomain.CurrentDomain.BaseDirectory & "Database1.mdb"
         con.ConnectionString = dbProvider & dbSource
@@ -29,7 +28,7 @@ Public Class LoginForm
             If Reader.HasRows = False Then
                 MessageBox.Show("Login failed")
             Else
-                'Hidden rather than closed: Form1 and the tests read txtUserName from this form
+                'Hidden rather than closed: Form1 and the test forms read txtUserName from this form
                 Me.Hide()
                 Form1.Show()
             End If
