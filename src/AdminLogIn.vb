@@ -56,17 +56,20 @@ Public Class adminLogIn
         'Open the database and set the Reader
         con.Open()
         Reader = cmd.ExecuteReader
+        Dim found As Boolean = Reader.HasRows
+        Reader.Close()
+        con.Close()
 
         'If no records are retrieved by the SQL then the login is incorrect and the form will remain open.
         'If a result is retrieved then the login is successful and the login form is closed and the main MDI form is opened.
         'The username textbox is selected ready for another try
-        If Reader.HasRows = False Then
+        If found = False Then
             LoginAttempts = LoginAttempts + 1
             'The user is given three attempts after which the application is forced to quit.
             If LoginAttempts >= 3 Then
                 MessageBox.Show("Too many attempts")
                 Application.ExitThread()
-
+                Exit Sub
             End If
 
             MessageBox.Show("Login failed")

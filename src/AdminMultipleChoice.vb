@@ -20,16 +20,17 @@ Public Class AdminMultipleChoice
             ' directory.
             dbSource = "Data Source = " & System.AppDomain.CurrentDomain.BaseDirectory & "Database1.mdb"
             con.ConnectionString = dbProvider & dbSource
-            ' The connection is opened here and not closed, so Fill leaves it open; the handlers
-            ' below close it later.
+            ' The connection is opened here and closed once the table is filled; the adapter opens
+            ' it again itself whenever it updates.
             con.Open()
 
             sql = "SELECT * FROM Questions"
             da = New OleDbDataAdapter(sql, con)
             da.Fill(ds, "database1")
+            con.Close()
 
-            ' Row count taken once at load; the navigation bounds depend on it, and only Delete
-            ' changes it.
+            ' Row count taken once at load; the navigation bounds depend on it, and Commit and
+            ' Delete change it.
             MaxRows = ds.Tables("database1").Rows.Count
         End Sub
 
@@ -87,6 +88,11 @@ Public Class AdminMultipleChoice
 
                 ds.Tables("database1").Rows.Add(NewRow)
                 da.Update(ds, "database1")
+                ' The database gives the new row its key, so the table is read again to hold the
+                ' key that later updates and deletes look the row up by, and the count grows by one.
+                ds.Tables("database1").Clear()
+                da.Fill(ds, "database1")
+                MaxRows = ds.Tables("database1").Rows.Count
                 MsgBox("New Record added to the Database")
 
                 btnCommit.Enabled = False
@@ -164,8 +170,8 @@ Public Class AdminMultipleChoice
                 MaxRows = MaxRows - 1 ' re-set the MaxRows property
                 inc = 0
                 da.Update(ds, "database1")
-                ' After the delete at least one row must remain, because row 0 is shown.
-                NavigateRecords()
+                ' Row 0 is shown, if a row remains.
+                If MaxRows > 0 Then NavigateRecords()
 
                 con.Close()
 
@@ -250,9 +256,9 @@ Public Class AdminMultipleChoice
 
             TimeAllowed.Text = NumericUpDown1.Text
             If TimeAllowed.Text = NumericUpDown1.Text Then
-                ' String plus number converts to a number, so the box shows one more than the
-                ' spinner, e.g. 120 becomes 121.
-                TimeAllowed.Text = TimeAllowed.Text + 1
+                ' The spinner's text can still hold its old value while ValueChanged runs, so the
+                ' box takes the new Value itself.
+                TimeAllowed.Text = NumericUpDown1.Value
             End If
 
 
@@ -260,8 +266,8 @@ Public Class AdminMultipleChoice
         End Sub
 
         Private Sub TimeAllowed_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimeAllowed.TextChanged
-            ' CDbl throws on empty or non-numeric text, so this box must always hold a number.
-            TimeAllowed.Text = CDbl(TimeAllowed.Text)
+            ' Val reads empty or non-numeric text as 0, so this box always holds a number.
+            TimeAllowed.Text = Val(TimeAllowed.Text)
             If TimeAllowed.Text = "0" Then
 
             End If

@@ -52,20 +52,18 @@ Public Class Form1
 
         'Loading the questions at start
         sql = "SELECT * FROM Questions"
-        ' da now holds the Questions query, so anything building update commands from da works
-        ' against Questions.
-        da = New OleDb.OleDbDataAdapter(sql, con)
-        ' Both fills go into the same "database1" table, so question rows are appended after the
-        ' user rows and MaxRows counts both.
-        da.Fill(ds, "database1")
-        MaxRows = ds.Tables("database1").Rows.Count
+        ' The questions have an adapter and a table of their own, so da and "database1" keep the
+        ' user's row for the update button.
+        Dim questionsAdapter As New OleDb.OleDbDataAdapter(sql, con)
+        questionsAdapter.Fill(ds, "Questions")
+        MaxRows = ds.Tables("Questions").Rows.Count
         'telling us the amount of rows based on the table
         con.Close()
 
 
     End Sub
 
-    Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate.Click
         ' update button updates the database using the data adapter.
 
         Dim cb As New OleDb.OleDbCommandBuilder(da)
@@ -123,8 +121,8 @@ Public Class Form1
         Dim frm As New MultipleChoiceContestantvb
 
         frm.Timer1.Start()
+        frm.Button1.Enabled = True
         frm.ShowDialog()
-        MultipleChoiceContestantvb.Button1.Enabled = True
 
         Me.Close()
     End Sub

@@ -35,6 +35,8 @@ Public Class MultipleChoiceContestantvb
         Form1.Close()
         con.Close()
 
+        ' The test starts once: a second start would load the questions again and restart the time.
+        Button1.Enabled = False
         Timer1.Start()
 
         If TextBox1.Text = "0" Then Timer1.Stop()
@@ -85,8 +87,9 @@ Public Class MultipleChoiceContestantvb
             UsersAnswerTextBox3.Text = ""
         End If
         ' An answer box becomes "1" only for the checked option, and the other two are cleared. A
-        ' match with that option's "1" flag adds one point.
-        If UsersAnswerTextBox1.Text = RadioButton1TextBox.Text Then
+        ' match of the checked option with its "1" flag adds one point, once a question is on
+        ' screen and not yet scored.
+        If inc < MaxRows AndAlso RadioButton1.Checked AndAlso UsersAnswerTextBox1.Text = RadioButton1TextBox.Text Then
             ResultTextBox.Text = "1"
         End If
         If ResultTextBox.Text = "1" Then
@@ -105,7 +108,7 @@ Public Class MultipleChoiceContestantvb
             UsersAnswerTextBox3.Text = ""
 
         End If
-        If UsersAnswerTextBox2.Text = RadioButton2TextBox.Text Then
+        If inc < MaxRows AndAlso RadioButton2.Checked AndAlso UsersAnswerTextBox2.Text = RadioButton2TextBox.Text Then
             ResultTextBox2.Text = "1"
         End If
         If ResultTextBox2.Text = "1" Then
@@ -120,7 +123,7 @@ Public Class MultipleChoiceContestantvb
             UsersAnswerTextBox2.Text = ""
             UsersAnswerTextBox1.Text = ""
         End If
-        If UsersAnswerTextBox3.Text = RadioButton3TextBox.Text Then
+        If inc < MaxRows AndAlso RadioButton3.Checked AndAlso UsersAnswerTextBox3.Text = RadioButton3TextBox.Text Then
             ResultTextBox3.Text = "1"
         End If
         If ResultTextBox3.Text = "1" Then
@@ -132,13 +135,15 @@ Public Class MultipleChoiceContestantvb
 
         End If
 
-        ' The index advances only while a further row exists. On the last question it stays put.
+        ' The index advances only while a further row exists. Past the last question it marks
+        ' that question as scored.
         If inc < MaxRows - 1 Then
 
             inc = inc + 1
             NavigateRecords()
         Else
             MsgBox("No More Questions")
+            inc = MaxRows
 
         End If
         con.Close()

@@ -184,13 +184,13 @@ Public Class QuizConnections
             NumericUpDown1.Maximum = 480
             NumericUpDown1.Increment = 1
         Next
-        ' Setting the text raises TimeAllowed.TextChanged, which converts it with CDbl.
+        ' Setting the text raises TimeAllowed.TextChanged, which converts it with Val.
         TimeAllowed.Text = NumericUpDown1.Text
 
         If TimeAllowed.Text = NumericUpDown1.Text Then
-            ' The test is always true right after the assignment, so the box shows one more than
-            ' the spinner: a spinner value of 5 gives 6.
-            TimeAllowed.Text += 1
+            ' The spinner's text can still hold its old value while ValueChanged runs, so the box
+            ' takes the new Value itself: a spinner value of 5 gives 5.
+            TimeAllowed.Text = NumericUpDown1.Value
 
         Else
 
@@ -199,10 +199,10 @@ Public Class QuizConnections
     End Sub
 
     Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles TimeAllowed.TextChanged
-        ' Runs on every change, including each keystroke. CDbl rewrites the text in canonical
+        ' Runs on every change, including each keystroke. Val rewrites the text in canonical
         ' numeric form, so "07" becomes "7" and raises TextChanged once more before it settles.
-        ' Empty or non-numeric text throws InvalidCastException.
-        TimeAllowed.Text = CDbl(TimeAllowed.Text)
+        ' Empty or non-numeric text reads as 0.
+        TimeAllowed.Text = Val(TimeAllowed.Text)
         If TimeAllowed.Text = "0" Then
         End If
     End Sub

@@ -106,196 +106,196 @@ Partial Class QuizConnections1
         '
         'Question22
         '
-        Me.Question22.Location = New System.Drawing.Point(-320, 394)
+        Me.Question22.Location = New System.Drawing.Point(12, 1252)
         Me.Question22.Name = "Question22"
         Me.Question22.Size = New System.Drawing.Size(313, 20)
         Me.Question22.TabIndex = 96
         '
         'Question21
         '
-        Me.Question21.Location = New System.Drawing.Point(-320, 368)
+        Me.Question21.Location = New System.Drawing.Point(12, 1226)
         Me.Question21.Name = "Question21"
         Me.Question21.Size = New System.Drawing.Size(313, 20)
         Me.Question21.TabIndex = 95
         '
         'Question20
         '
-        Me.Question20.Location = New System.Drawing.Point(-320, 342)
+        Me.Question20.Location = New System.Drawing.Point(12, 1200)
         Me.Question20.Name = "Question20"
         Me.Question20.Size = New System.Drawing.Size(313, 20)
         Me.Question20.TabIndex = 94
         '
         'Question19
         '
-        Me.Question19.Location = New System.Drawing.Point(-320, 316)
+        Me.Question19.Location = New System.Drawing.Point(12, 1174)
         Me.Question19.Name = "Question19"
         Me.Question19.Size = New System.Drawing.Size(313, 20)
         Me.Question19.TabIndex = 93
         '
         'Question18
         '
-        Me.Question18.Location = New System.Drawing.Point(-320, 290)
+        Me.Question18.Location = New System.Drawing.Point(12, 1148)
         Me.Question18.Name = "Question18"
         Me.Question18.Size = New System.Drawing.Size(313, 20)
         Me.Question18.TabIndex = 92
         '
         'Answer3
         '
-        Me.Answer3.Location = New System.Drawing.Point(212, -100)
+        Me.Answer3.Location = New System.Drawing.Point(389, 758)
         Me.Answer3.Name = "Answer3"
         Me.Answer3.Size = New System.Drawing.Size(393, 20)
         Me.Answer3.TabIndex = 91
         '
         'Answer4
         '
-        Me.Answer4.Location = New System.Drawing.Point(212, -74)
+        Me.Answer4.Location = New System.Drawing.Point(389, 784)
         Me.Answer4.Name = "Answer4"
         Me.Answer4.Size = New System.Drawing.Size(393, 20)
         Me.Answer4.TabIndex = 90
         '
         'Answer5
         '
-        Me.Answer5.Location = New System.Drawing.Point(212, -48)
+        Me.Answer5.Location = New System.Drawing.Point(389, 810)
         Me.Answer5.Name = "Answer5"
         Me.Answer5.Size = New System.Drawing.Size(393, 20)
         Me.Answer5.TabIndex = 89
         '
         'Answer6
         '
-        Me.Answer6.Location = New System.Drawing.Point(212, -22)
+        Me.Answer6.Location = New System.Drawing.Point(389, 836)
         Me.Answer6.Name = "Answer6"
         Me.Answer6.Size = New System.Drawing.Size(393, 20)
         Me.Answer6.TabIndex = 88
         '
         'Question13
         '
-        Me.Question13.Location = New System.Drawing.Point(-320, 160)
+        Me.Question13.Location = New System.Drawing.Point(12, 1018)
         Me.Question13.Name = "Question13"
         Me.Question13.Size = New System.Drawing.Size(313, 20)
         Me.Question13.TabIndex = 76
         '
         'Question14
         '
-        Me.Question14.Location = New System.Drawing.Point(-320, 186)
+        Me.Question14.Location = New System.Drawing.Point(12, 1044)
         Me.Question14.Name = "Question14"
         Me.Question14.Size = New System.Drawing.Size(313, 20)
         Me.Question14.TabIndex = 75
         '
         'Question15
         '
-        Me.Question15.Location = New System.Drawing.Point(-320, 212)
+        Me.Question15.Location = New System.Drawing.Point(12, 1070)
         Me.Question15.Name = "Question15"
         Me.Question15.Size = New System.Drawing.Size(313, 20)
         Me.Question15.TabIndex = 74
         '
         'Question16
         '
-        Me.Question16.Location = New System.Drawing.Point(-320, 238)
+        Me.Question16.Location = New System.Drawing.Point(12, 1096)
         Me.Question16.Name = "Question16"
         Me.Question16.Size = New System.Drawing.Size(313, 20)
         Me.Question16.TabIndex = 73
         '
         'Question17
         '
-        Me.Question17.Location = New System.Drawing.Point(-320, 264)
+        Me.Question17.Location = New System.Drawing.Point(12, 1122)
         Me.Question17.Name = "Question17"
         Me.Question17.Size = New System.Drawing.Size(313, 20)
         Me.Question17.TabIndex = 72
         '
         'Question3
         '
-        Me.Question3.Location = New System.Drawing.Point(-320, -100)
+        Me.Question3.Location = New System.Drawing.Point(12, 758)
         Me.Question3.Name = "Question3"
         Me.Question3.Size = New System.Drawing.Size(313, 20)
         Me.Question3.TabIndex = 71
         '
         'Question4
         '
-        Me.Question4.Location = New System.Drawing.Point(-320, -74)
+        Me.Question4.Location = New System.Drawing.Point(12, 784)
         Me.Question4.Name = "Question4"
         Me.Question4.Size = New System.Drawing.Size(313, 20)
         Me.Question4.TabIndex = 70
         '
         'Question5
         '
-        Me.Question5.Location = New System.Drawing.Point(-320, -48)
+        Me.Question5.Location = New System.Drawing.Point(12, 810)
         Me.Question5.Name = "Question5"
         Me.Question5.Size = New System.Drawing.Size(313, 20)
         Me.Question5.TabIndex = 69
         '
         'Question6
         '
-        Me.Question6.Location = New System.Drawing.Point(-320, -22)
+        Me.Question6.Location = New System.Drawing.Point(12, 836)
         Me.Question6.Name = "Question6"
         Me.Question6.Size = New System.Drawing.Size(313, 20)
         Me.Question6.TabIndex = 68
         '
         'Question7
         '
-        Me.Question7.Location = New System.Drawing.Point(-320, 4)
+        Me.Question7.Location = New System.Drawing.Point(12, 862)
         Me.Question7.Name = "Question7"
         Me.Question7.Size = New System.Drawing.Size(313, 20)
         Me.Question7.TabIndex = 67
         '
         'Question8
         '
-        Me.Question8.Location = New System.Drawing.Point(-320, 30)
+        Me.Question8.Location = New System.Drawing.Point(12, 888)
         Me.Question8.Name = "Question8"
         Me.Question8.Size = New System.Drawing.Size(313, 20)
         Me.Question8.TabIndex = 66
         '
         'Question9
         '
-        Me.Question9.Location = New System.Drawing.Point(-320, 56)
+        Me.Question9.Location = New System.Drawing.Point(12, 914)
         Me.Question9.Name = "Question9"
         Me.Question9.Size = New System.Drawing.Size(313, 20)
         Me.Question9.TabIndex = 65
         '
         'Question10
         '
-        Me.Question10.Location = New System.Drawing.Point(-320, 82)
+        Me.Question10.Location = New System.Drawing.Point(12, 940)
         Me.Question10.Name = "Question10"
         Me.Question10.Size = New System.Drawing.Size(313, 20)
         Me.Question10.TabIndex = 64
         '
         'Question11
         '
-        Me.Question11.Location = New System.Drawing.Point(-320, 108)
+        Me.Question11.Location = New System.Drawing.Point(12, 966)
         Me.Question11.Name = "Question11"
         Me.Question11.Size = New System.Drawing.Size(313, 20)
         Me.Question11.TabIndex = 63
         '
         'Question12
         '
-        Me.Question12.Location = New System.Drawing.Point(-320, 134)
+        Me.Question12.Location = New System.Drawing.Point(12, 992)
         Me.Question12.Name = "Question12"
         Me.Question12.Size = New System.Drawing.Size(313, 20)
         Me.Question12.TabIndex = 62
         '
         'Answer2
         '
-        Me.Answer2.Location = New System.Drawing.Point(212, -126)
+        Me.Answer2.Location = New System.Drawing.Point(389, 732)
         Me.Answer2.Name = "Answer2"
         Me.Answer2.Size = New System.Drawing.Size(393, 20)
         Me.Answer2.TabIndex = 61
         '
         'Answer1
         '
-        Me.Answer1.Location = New System.Drawing.Point(212, -152)
+        Me.Answer1.Location = New System.Drawing.Point(389, 706)
         Me.Answer1.Name = "Answer1"
         Me.Answer1.Size = New System.Drawing.Size(393, 20)
         Me.Answer1.TabIndex = 60
         '
         'Question1
         '
-        Me.Question1.Location = New System.Drawing.Point(-320, -152)
+        Me.Question1.Location = New System.Drawing.Point(12, 706)
         Me.Question1.Name = "Question1"
         Me.Question1.Size = New System.Drawing.Size(313, 20)
         Me.Question1.TabIndex = 59
         '
         'Question2
         '
-        Me.Question2.Location = New System.Drawing.Point(-320, -126)
+        Me.Question2.Location = New System.Drawing.Point(12, 732)
         Me.Question2.Name = "Question2"
         Me.Question2.Size = New System.Drawing.Size(313, 20)
         Me.Question2.TabIndex = 58

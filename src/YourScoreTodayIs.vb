@@ -19,8 +19,8 @@ Public Class YourScoreTodayIs
     Private intNum1, intNum2 As Integer
 
     ''' <summary>
-    ''' Opens a connection to Database1.mdb beside the executable when the form loads. Nothing here
-    ''' closes it, so it stays open while the form lives.
+    ''' Opens a connection to Database1.mdb beside the executable when the form loads, and closes it
+    ''' again, so that it does not stay open after the form closes.
     ''' </summary>
     Private Sub YourScoreTodayIs_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -30,6 +30,7 @@ Public Class YourScoreTodayIs
         con.Open()
 
         Dim cb As OleDbCommandBuilder = New OleDbCommandBuilder(da)
+        con.Close()
 
     End Sub
 

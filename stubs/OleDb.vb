@@ -88,9 +88,12 @@ Namespace Global.System.Data.OleDb
         End Sub
     End Class
 
-    ' Only HasRows is read, so the rows themselves are not kept.
+    ' Only HasRows is read, so the rows themselves are not kept and Close has nothing to release.
     Public Class OleDbDataReader
         Public Property HasRows As Boolean
+
+        Public Sub Close()
+        End Sub
     End Class
 
     Public Class OleDbDataAdapter

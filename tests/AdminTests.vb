@@ -28,9 +28,32 @@ Public Class AdminTests
                 editor.Option1.Text = "365"
                 editor.Option2.Text = "366"
                 editor.RadioButton1.Checked = True
+                editor.TimeAllowed.Text = ""
+                editor.NumericUpDown1.Value = 45
+                Assert.Equal("45", editor.TimeAllowed.Text)
                 Assert.Equal({"Data updated"}, Run(AddressOf editor.btnUpdate.PerformClick))
-                Assert.Equal("How many days are there in a common year?|365|366|364|1|0|0",
-                             Query("SELECT UserName, UserPassword, UserTimer, UserScore1, RadioTextBox1TextBox, RadioTextBox2TextBox, RadioTextBox3TextBox FROM Questions WHERE ID = 2"))
+                Assert.Equal("How many days are there in a common year?|45|365|366|364|1|0|0",
+                             Query("SELECT UserName, TimeAllowed, UserPassword, UserTimer, UserScore1, RadioTextBox1TextBox, RadioTextBox2TextBox, RadioTextBox3TextBox FROM Questions WHERE ID = 2"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CommittedQuestionIsReachedAndTheLastQuestionCanBeDeleted()
+        OnUiThread(
+            Sub()
+                Query("DELETE FROM Questions WHERE ID > 1")
+                Dim editor As New AdminMultipleChoice()
+                editor.Show()
+                editor.Questions.Text = "What is 2 plus 2?"
+                editor.Option1.Text = "4"
+                Assert.Equal({"New Record added to the Database"}, Run(Sub() Click(editor.btnCommit)))
+                Assert.Empty(Run(AddressOf editor.btnLast.PerformClick))
+                Assert.Equal("What is 2 plus 2?", editor.Questions.Text)
+
+                editor.btnFirst.PerformClick()
+                Run(Sub() Click(editor.btnDelete))
+                Run(Sub() Click(editor.btnDelete))
+                Assert.Equal("0", Query("SELECT count(*) FROM Questions"))
             End Sub)
     End Sub
 

@@ -32,6 +32,37 @@ Public Class ContestantTests
     End Sub
 
     <Fact>
+    Public Sub MultipleChoiceTestGivesNoPointForAnUncheckedStaleOrRepeatedAnswer()
+        OnUiThread(
+            Sub()
+                Dim test As New MultipleChoiceContestantvb()
+                test.Show()
+                Run(AddressOf test.NextQuestion.PerformClick)
+                test.Button1.PerformClick()
+                ' Option 2 is wrong for the first question, option 3 for the second
+                test.RadioButton2.Checked = True
+                test.NextQuestion.PerformClick()
+                test.RadioButton3.Checked = True
+                test.NextQuestion.PerformClick()
+                Assert.Equal("0", test.Label13.Text)
+                test.Button1.PerformClick()
+                Assert.Equal("Which planet is known as the Red Planet?", test.Question1.Text)
+
+                ' Option 3 is right for the last question, which scores once however often Next is clicked
+                Dim messages = Run(Sub()
+                                       For question = 1 To 25
+                                           test.NextQuestion.PerformClick()
+                                       Next
+                                   End Sub)
+                Assert.Equal("How many weeks are there in a year?", test.Question1.Text)
+                Dim score = test.Label13.Text
+                Assert.Equal({"No More Questions"}, messages)
+                Assert.Equal({"No More Questions"}, Run(AddressOf test.NextQuestion.PerformClick))
+                Assert.Equal(score, test.Label13.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub LeaderBoardRanksTheScoresAsNumbers()
         OnUiThread(
             Sub()

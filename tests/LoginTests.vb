@@ -13,6 +13,10 @@ Public Class LoginTests
                 Assert.False(login.Visible)
                 Assert.True(Forms.Form1.Visible)
                 Assert.Equal("alice", Forms.Form1.UserNameLoggedInLabel.Text)
+
+                Forms.Form1.UserScore1TxtBox.Text = "9"
+                Assert.Equal({"Data updated"}, Run(Sub() Click(Forms.Form1.btnUpdate)))
+                Assert.Equal("alice|9", Query("SELECT UserName, UserScore1 FROM tblContacts WHERE UserScore1 = '9'"))
             End Sub)
     End Sub
 

@@ -41,8 +41,27 @@ Public Class WrittenTestTests
                 Assert.Equal("120", editor.TimeAllowed.Text)
                 editor.Question27.Text = "How many days are there in a fortnight?"
                 editor.Answer27.Text = "14"
+                editor.TimeAllowed.Text = ""
+                editor.NumericUpDown1.Value = 90
+                Assert.Equal("90", editor.TimeAllowed.Text)
                 Assert.Equal({"Data updated"}, Run(AddressOf editor.AdminUpdateQuestions.PerformClick))
                 Assert.Equal("How many days are there in a fortnight?|14", Query("SELECT UserName, Answer FROM Questions WHERE ID = 27"))
+                Assert.Equal("90", Query("SELECT TimeAllowed FROM Questions WHERE ID = 1"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub QuizConnections1ShowsAndSavesItsBoxes()
+        OnUiThread(
+            Sub()
+                Dim editor As New QuizConnections1()
+                editor.Show()
+                Assert.Equal("How many days are there in a leap year?", editor.Question2.Text)
+                editor.AutoScrollPosition = Drawing.Point.Empty
+                Assert.DoesNotContain(editor.Controls.Cast(Of Control)(), Function(box) box.Left < 0 OrElse box.Top < 0)
+                editor.Answer2.Text = "366 days"
+                Assert.Equal({"Data updated"}, Run(AddressOf editor.AdminUpdateQuestions.PerformClick))
+                Assert.Equal("366 days", Query("SELECT Answer FROM Questions WHERE ID = 2"))
             End Sub)
     End Sub
 End Class
