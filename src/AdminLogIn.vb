@@ -14,7 +14,7 @@ Public Class adminLogIn
     'Variable to count the number of times the user has incorrectly entered the password
     Dim LoginAttempts As Integer
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub adminLogIn_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Hides the characters as a default
         txtPassword.PasswordChar = Convert.ToChar(Convert.ToUInt32("6c", 16))
     End Sub

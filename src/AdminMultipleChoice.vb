@@ -34,7 +34,7 @@ Public Class AdminMultipleChoice
             MaxRows = ds.Tables("database1").Rows.Count
         End Sub
 
-        Private Sub adminName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Questions.TextChanged
+        Private Sub Questions_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Questions.TextChanged
 
         End Sub
 
@@ -211,10 +211,7 @@ Public Class AdminMultipleChoice
 
         End Sub
 
-        ''' <summary>
-        ''' Handles btnNext.Click, so this steps forward one row despite its name.
-        ''' </summary>
-        Private Sub btnFirst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNext.Click
+        Private Sub btnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNext.Click
 
             If inc <> MaxRows - 1 Then
                 inc = inc + 1
@@ -287,7 +284,7 @@ Public Class AdminMultipleChoice
 
         End Sub
 
-        Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles instructionsForAddingQuestions.Click
+        Private Sub instructionsForAddingQuestions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles instructionsForAddingQuestions.Click
             InstructionsAddQuestions.Show()
         End Sub
 
@@ -303,10 +300,7 @@ Public Class AdminMultipleChoice
 
         End Sub
 
-        ''' <summary>
-        ''' Handles btnFirst.Click, so this jumps to row 0 despite its name.
-        ''' </summary>
-        Private Sub btnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFirst.Click
+        Private Sub btnFirst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFirst.Click
 
             If inc <> 0 Then
                 inc = 0
@@ -320,7 +314,7 @@ Public Class AdminMultipleChoice
 
         End Sub
 
-        Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AdminMultipleChoiceLogOutButton.Click
+        Private Sub AdminMultipleChoiceLogOutButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AdminMultipleChoiceLogOutButton.Click
 
             LoginForm.Show()
             Me.Close()

@@ -22,7 +22,7 @@ Public Class Form1
     Dim UserName As String
     Dim cmd As Object = New OleDb.OleDbCommand
 
-    Private Sub frmMainform_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         'welcome bar to display users name
         If LoginForm.txtUserName.Text <> "" Then

@@ -79,7 +79,7 @@ Public Class MultipleChoiceContestantvb
     Private Sub Label5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label5.Click
 
     End Sub
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NextQuestion.Click
+    Private Sub NextQuestion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NextQuestion.Click
 
         If RadioButton1.Checked = True Then
             UsersAnswerTextBox1.Text = "1"
@@ -167,7 +167,7 @@ Public Class MultipleChoiceContestantvb
 
     End Sub
 
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1TextBox.TextChanged
+    Private Sub Timer1TextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1TextBox.TextChanged
 
     End Sub
 
@@ -209,7 +209,7 @@ Public Class MultipleChoiceContestantvb
         con.Close()
 
     End Sub
-    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SendScoreToDatabase.Click
+    Private Sub SendScoreToDatabase_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SendScoreToDatabase.Click
         Dim cmd As New OleDbCommand()
 
         cmd.CommandType = CommandType.Text
@@ -261,7 +261,7 @@ Public Class MultipleChoiceContestantvb
         System.Diagnostics.Process.Start("http://www.quizforum.example/computer-help-forum/showthread.php?tid=25")
     End Sub
 
-    Private Sub Button2_Click_3(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LogOutButton.Click
+    Private Sub LogOutButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LogOutButton.Click
         LoginForm.Show()
         Me.Close()
     End Sub

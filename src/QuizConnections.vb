@@ -107,7 +107,7 @@ Public Class QuizConnections
         Answer26.Text = ds.Tables("database1").Rows(25).Item(2)
         Answer27.Text = ds.Tables("database1").Rows(26).Item(2)
     End Sub
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles AdminUpdateQuestions.Click
+    Private Sub AdminUpdateQuestions_Click(sender As Object, e As EventArgs) Handles AdminUpdateQuestions.Click
         'Update the database with the new questions and answers
         Dim cb As New OleDb.OleDbCommandBuilder(da)
         ' The time allowed is kept only in row 0, column 4; other rows' column 4 is never read or
@@ -198,7 +198,7 @@ Public Class QuizConnections
 
     End Sub
 
-    Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles TimeAllowed.TextChanged
+    Private Sub TimeAllowed_TextChanged(sender As Object, e As EventArgs) Handles TimeAllowed.TextChanged
         ' Runs on every change, including each keystroke. Val rewrites the text in canonical
         ' numeric form, so "07" becomes "7" and raises TextChanged once more before it settles.
         ' Empty or non-numeric text reads as 0.

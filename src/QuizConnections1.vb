@@ -38,7 +38,7 @@ Public Class QuizConnections1
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AdminUpdateQuestions.Click
+    Private Sub AdminUpdateQuestions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AdminUpdateQuestions.Click
         ' The builder makes the UPDATE commands from the SELECT in da, so Load must have run
         ' first, and the Questions table needs a primary key.
         Dim cmdBuilder As New OleDbCommandBuilder(da)
@@ -68,7 +68,7 @@ Public Class QuizConnections1
 
     End Sub
 
-    Private Sub TextBox21_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Question28.TextChanged
+    Private Sub Question28_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Question28.TextChanged
 
     End Sub
 End Class

@@ -172,7 +172,7 @@ Partial Public Class TestersQuestions
         AnswerQuestion26.Enabled = False
         AnswerQuestion27.Enabled = False
     End Sub
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CorrectAnswersAre.Click
+    Private Sub CorrectAnswersAre_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CorrectAnswersAre.Click
 
         dbProvider = "PROVIDER=Microsoft.Jet.OLEDB.4.0;"
         dbSource = "Data Source = " & System.AppDomain.CurrentDomain.BaseDirectory & "Database1.mdb"
@@ -362,7 +362,7 @@ Partial Public Class TestersQuestions
 
     End Sub
 
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RightOrWrong1.TextChanged
+    Private Sub RightOrWrong1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RightOrWrong1.TextChanged
 
     End Sub
 
@@ -373,14 +373,14 @@ Partial Public Class TestersQuestions
     Private Sub Label7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
-    Private Sub TextBox1_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Total.TextChanged
+    Private Sub Total_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Total.TextChanged
 
     End Sub
 
     ''' <summary>
     ''' Records the total shown in Total against the signed-in user in tblContacts.
     ''' </summary>
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SubmitScore.Click
+    Private Sub SubmitScore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SubmitScore.Click
 
         Dim cmd As New OleDbCommand
         cmd.CommandType = CommandType.Text
