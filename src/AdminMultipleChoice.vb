@@ -240,12 +240,10 @@ Public Class AdminMultipleChoice
         Private Sub NumericUpDown1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown1.ValueChanged
 
             Dim inc As Integer
-            Dim score As Integer
-            score = CInt(NumericUpDown1.Value)
 
             ' The range is set only once the value is 1 or more. Until then the control keeps its
             ' default maximum of 100.
-            For inc = 1 To score
+            For inc = 1 To CInt(NumericUpDown1.Value)
                 NumericUpDown1.Minimum = 0
                 NumericUpDown1.Maximum = 400
                 NumericUpDown1.Increment = 1

@@ -1,7 +1,4 @@
-Imports System.Windows.Forms
-Imports System.Data
 Imports System.Data.OleDb
-Imports System.Object
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class TestersQuestions
