@@ -33,7 +33,7 @@ Partial Class InstructionsForTimer
         Me.Label1.Size = New System.Drawing.Size(700, 200)
         Me.Label1.TabIndex = 0
         Me.Label1.Text = "Set Quiz Timer sets the number of seconds that a contestant has for the test, up to 400." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-    "The box beside the spinner shows one more than the spinner: 120 shows 121, and 121 is what is saved." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+    "The box beside the spinner shows the spinner's value: 120 shows 120, and 120 is what is saved." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
     "The time is saved with the question on screen when you click Update Question In Database." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
     "The test takes its time from the first question, so show the first question" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
     "(Next Record, then Previous Record) before you click Update."
